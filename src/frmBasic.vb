@@ -15,33 +15,40 @@ Public Class frmBasic
   End Sub
 
   Private Sub picNetz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picNetz.Click
-    ' A closed form is disposed and cannot be shown again, so a new instance replaces it.
+    ' A closed form is disposed and cannot be shown again, so a new instance replaces it. Mono
+    ' cannot close a form whose MdiParent was first set in its Load, so it is set before Show.
     If clsDaten.fNetz Is Nothing OrElse clsDaten.fNetz.IsDisposed Then clsDaten.fNetz = New frmNetz
+    clsDaten.fNetz.MdiParent = My.Forms.MDIFormular
     clsDaten.fNetz.Show()
   End Sub
 
   Private Sub picTrafo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picTrafo.Click
     If clsDaten.fTrafo Is Nothing OrElse clsDaten.fTrafo.IsDisposed Then clsDaten.fTrafo = New frmTrafo
+    clsDaten.fTrafo.MdiParent = My.Forms.MDIFormular
     clsDaten.fTrafo.Show()
   End Sub
 
   Private Sub picVorbelastung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picVorbelastung.Click
     If clsDaten.fVorbelastung Is Nothing OrElse clsDaten.fVorbelastung.IsDisposed Then clsDaten.fVorbelastung = New frmVorbelastung
+    clsDaten.fVorbelastung.MdiParent = My.Forms.MDIFormular
     clsDaten.fVorbelastung.Show()
   End Sub
 
   Private Sub btnKabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKabel.Click
     If clsDaten.fKabel Is Nothing OrElse clsDaten.fKabel.IsDisposed Then clsDaten.fKabel = New frmKabel
+    clsDaten.fKabel.MdiParent = My.Forms.MDIFormular
     clsDaten.fKabel.Show()
   End Sub
 
   Private Sub picMotor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMotor.Click
     If clsDaten.fMotor Is Nothing OrElse clsDaten.fMotor.IsDisposed Then clsDaten.fMotor = New frmMotor
+    clsDaten.fMotor.MdiParent = My.Forms.MDIFormular
     clsDaten.fMotor.Show()
   End Sub
 
   Private Sub btnBerechnung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBerechnung.Click
     If clsDaten.fBerechnung Is Nothing OrElse clsDaten.fBerechnung.IsDisposed Then clsDaten.fBerechnung = New frmBerechnung
+    clsDaten.fBerechnung.MdiParent = My.Forms.MDIFormular
     clsDaten.fBerechnung.Show()
   End Sub
 

@@ -67,6 +67,7 @@ Partial Class frmBerechnung
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmBerechnung"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Motorhochlaufkennlinien"
         CType(Me.Chart1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

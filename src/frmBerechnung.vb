@@ -128,7 +128,7 @@ Public Class frmBerechnung
         If clsDaten.TH > 19 And clsDaten.TH <= 40 Then
             clsDaten.ZT = 40
         End If
-        If clsDaten.TH > 39 And clsDaten.TH <= 60 Then
+        If clsDaten.TH > 40 And clsDaten.TH <= 60 Then
             clsDaten.ZT = 60
         End If
 

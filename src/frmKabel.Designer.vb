@@ -261,6 +261,7 @@ Partial Class frmKabel
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.Name = "frmKabel"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Motorkabel"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()

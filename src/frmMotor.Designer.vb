@@ -523,6 +523,7 @@ Partial Class frmMotor
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmMotor"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Motor"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()

@@ -168,6 +168,7 @@ Partial Class frmNetz
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmNetz"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Netz"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()

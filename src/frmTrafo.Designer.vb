@@ -273,6 +273,7 @@ Partial Class frmTrafo
     Me.MaximizeBox = False
     Me.MinimizeBox = False
     Me.Name = "frmTrafo"
+    Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
     Me.Text = "Transformator"
     Me.GroupBox1.ResumeLayout(False)
     Me.GroupBox1.PerformLayout()

@@ -161,6 +161,7 @@ Partial Class frmVorbelastung
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmVorbelastung"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Vorbelastung"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
