@@ -43,21 +43,21 @@ Module Programm
         clsDaten.fMotor.btnEingabe.PerformClick()
     End Sub
 
-    ''' <summary>Runs aktion and closes every modal window it opens once fertig says so; returns
-    ''' the titles of those windows.</summary>
+    ''' <summary>Runs aktion and closes every dialog or print preview it opens once fertig says so;
+    ''' returns the titles of those windows.</summary>
     Public Function Schliessend(ByVal aktion As Action, Optional ByVal fertig As Func(Of Form, Boolean) = Nothing) As List(Of String)
         Dim titel As New List(Of String)
         Dim offen As Form = Nothing
-        Dim uhr As New Timer With {.Interval = 50}
         Dim start As Date = Now
+        Dim uhr As New Timer With {.Interval = 50}
         AddHandler uhr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms
-                                     If f.Modal AndAlso f IsNot offen Then
+                                     If (f.Modal OrElse TypeOf f Is PrintPreviewDialog) AndAlso f.Visible AndAlso f IsNot offen Then
                                          offen = f
                                          titel.Add(f.Text)
                                      End If
                                  Next
-                                 If offen IsNot Nothing AndAlso Not offen.IsDisposed AndAlso offen.Visible AndAlso
+                                 If offen IsNot Nothing AndAlso offen.Visible AndAlso
                                     (fertig Is Nothing OrElse fertig(offen) OrElse (Now - start).TotalSeconds > 20) Then
                                      offen.Close()
                                  End If
@@ -65,6 +65,11 @@ Module Programm
         uhr.Start()
         Try
             aktion()
+            ' A preview shown without ShowDialog is still open here.
+            Do While (Now - start).TotalSeconds < 25 AndAlso Application.OpenForms.OfType(Of PrintPreviewDialog)().Any(Function(f) f.Visible)
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
         Finally
             uhr.Stop()
             uhr.Dispose()
