@@ -47,5 +47,16 @@ Public Class BerechnungTests
         Assert.Equal("Hochlaufzeit tH = 14,22 s", clsDaten.fBasic.lblTH.Text)
         Assert.Equal(20.0, clsDaten.ZT)
         Assert.Equal(20.4, clsDaten.fBerechnung.Chart1.Series(0).Points.Last().X, 6)
+
+        ' A run-up time between 39 and 40 s still takes the 40 s unit.
+        Klicken(clsDaten.fBasic.btnKabel)
+        clsDaten.fKabel.numLK.Text = "190"
+        clsDaten.fKabel.btnEingabe.PerformClick()
+        Klicken(clsDaten.fBasic.picMotor)
+        clsDaten.fMotor.numIAM.Text = "57,3"
+        clsDaten.fMotor.btnEingabe.PerformClick()
+        clsDaten.fBasic.btnBerechnung.PerformClick()
+        Assert.InRange(clsDaten.TH, 39.0, 40.0)
+        Assert.Equal(40.0, clsDaten.ZT)
     End Sub
 End Class
