@@ -7,7 +7,7 @@ Imports Motor
 ''' <summary>Drives the program as a user does: starts it, clicks and answers its dialogs.</summary>
 Module Programm
     ''' <summary>Starts the program as My.Application does, with fresh windows and nothing stored.</summary>
-    Public Function Starten(Optional vorher As Action = Nothing) As MDIFormular
+    Public Function Starten() As MDIFormular
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
@@ -22,7 +22,6 @@ Module Programm
         clsDaten.fKabel = New frmKabel
         clsDaten.fMotor = New frmMotor
         clsDaten.fBerechnung = New frmBerechnung
-        If vorher IsNot Nothing Then vorher()
         Dim mdi As MDIFormular = Global.Motor.My.MyProject.Forms.MDIFormular
         mdi.Show()
         Application.DoEvents()
