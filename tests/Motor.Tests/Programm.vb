@@ -6,6 +6,36 @@ Imports Motor
 
 ''' <summary>Drives the program as a user does: starts it, clicks and answers its dialogs.</summary>
 Module Programm
+    Private ReadOnly Auftraege As New Concurrent.BlockingCollection(Of Action)
+    Private Faden As Threading.Thread
+
+    ''' <summary>Runs a test's steps on the one thread that runs every test, as the program runs on
+    ''' one: Mono ties each window to the thread that made it.</summary>
+    Public Sub ImProgramm(ByVal schritte As Action)
+        If Faden Is Nothing Then
+            Faden = New Threading.Thread(Sub()
+                                             For Each auftrag In Auftraege.GetConsumingEnumerable()
+                                                 auftrag()
+                                             Next
+                                         End Sub) With {.IsBackground = True}
+            Faden.SetApartmentState(Threading.ApartmentState.STA)
+            Faden.Start()
+        End If
+        Dim fehler As Exception = Nothing
+        Dim fertig As New Threading.ManualResetEventSlim
+        Auftraege.Add(Sub()
+                          Try
+                              schritte()
+                          Catch ex As Exception
+                              fehler = ex
+                          Finally
+                              fertig.Set()
+                          End Try
+                      End Sub)
+        fertig.Wait()
+        If fehler IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fehler).Throw()
+    End Sub
+
     ''' <summary>Starts the program as My.Application does, with fresh windows and nothing stored.</summary>
     Public Function Starten() As MDIFormular
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
