@@ -60,6 +60,7 @@ Public Class frmBasic
     Private Sub CaptureForm()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         ' Each HDC must be released before its Graphics is used again, since GDI+ calls on a
@@ -69,6 +70,8 @@ Public Class frmBasic
         BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, SRCCOPY)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     ''' <summary>
@@ -98,7 +101,7 @@ Public Class frmBasic
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
         If PrintPreviewDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                PrintPreviewDialog1.ShowDialog()
+                PrintDocument1.Print()
             Catch
                 MessageBox.Show("Fehler beim Drucken", _
                                 "Fehler")

@@ -128,7 +128,7 @@ Public Class frmBerechnung
         If clsDaten.TH > 19 And clsDaten.TH <= 40 Then
             clsDaten.ZT = 40
         End If
-        If clsDaten.TH > 40 And clsDaten.TH <= 60 Then
+        If clsDaten.TH > 40 Then
             clsDaten.ZT = 60
         End If
 
@@ -267,7 +267,7 @@ Public Class frmBerechnung
             D1(n) = Math.Exp(-C1(n)) 'Erholungsfunktion des Widerstandes
 
             'Wenn D1 kleiner gleich 1e-26 dann ist
-            If D1(n) <= (1E-26) Then    'Größere Werte als 1e-26 führen zum Overflow beim Ausführen
+            If D1(n) <= (1E-26) And i < L Then    'Größere Werte als 1e-26 führen zum Overflow beim Ausführen
                 Kurven_t_groesser_tH()
             End If
 

@@ -19,6 +19,7 @@ Public Class frmVorbelastung
             sTMP = "Zu hohe Vorbelastung des Netzes, es  wird" + Chr(13) + "eine andere Anschlussvariante empfolen!"
             MessageBox.Show(sTMP, "Warnung", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             SB = 0
+            fBasic.lblSB.Text = Nothing
         Else
             SB = CDbl(numSB.Text)
             fBasic.lblSB.Text = "Sb/SnT = " + SB.ToString

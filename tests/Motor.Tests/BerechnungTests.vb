@@ -33,6 +33,9 @@ Public Class BerechnungTests
             ' At the start the current is nearly the starting current Ia/In, at the end the load current Ib/In.
             Assert.Equal(6.5, f.Chart1.Series(0).Points(0).Y, 1)
             Assert.Equal(0.8, f.Chart1.Series(0).Points(174).Y, 9)
+            ' The thermal mean is the root mean square of the plotted current, also past the run-up.
+            Dim strom = f.Chart1.Series(0).Points
+            Assert.Equal(Math.Sqrt(strom.Sum(Function(p) 0.06 * p.Y ^ 2) / strom(174).X), f.Chart1.Series(1).Points(174).Y, 9)
         End Sub)
     End Sub
 
@@ -63,6 +66,14 @@ Public Class BerechnungTests
             clsDaten.fBasic.btnBerechnung.PerformClick()
             Assert.InRange(clsDaten.TH, 39.0, 40.0)
             Assert.Equal(40.0, clsDaten.ZT)
+
+            ' A run-up time above 60 s takes the 60 s unit.
+            Klicken(clsDaten.fBasic.picMotor)
+            clsDaten.fMotor.numIAM.Text = "100"
+            clsDaten.fMotor.btnEingabe.PerformClick()
+            clsDaten.fBasic.btnBerechnung.PerformClick()
+            Assert.True(clsDaten.TH > 60)
+            Assert.Equal(60.0, clsDaten.ZT)
         End Sub)
     End Sub
 End Class
