@@ -29,7 +29,7 @@ Partial Class frmKabel
         Me.numXK = New NumValueInputLib.NumValueInput
         Me.lblXK_ = New System.Windows.Forms.Label
         Me.lblXK = New System.Windows.Forms.Label
-        Me.lblKL_ = New System.Windows.Forms.Label
+        Me.lblLK_ = New System.Windows.Forms.Label
         Me.numLK = New NumValueInputLib.NumValueInput
         Me.lblQ_ = New System.Windows.Forms.Label
         Me.numQ = New NumValueInputLib.NumValueInput
@@ -49,7 +49,7 @@ Partial Class frmKabel
         Me.GroupBox1.Controls.Add(Me.numXK)
         Me.GroupBox1.Controls.Add(Me.lblXK_)
         Me.GroupBox1.Controls.Add(Me.lblXK)
-        Me.GroupBox1.Controls.Add(Me.lblKL_)
+        Me.GroupBox1.Controls.Add(Me.lblLK_)
         Me.GroupBox1.Controls.Add(Me.numLK)
         Me.GroupBox1.Controls.Add(Me.lblQ_)
         Me.GroupBox1.Controls.Add(Me.numQ)
@@ -135,14 +135,14 @@ Partial Class frmKabel
         Me.lblXK.TabIndex = 6
         Me.lblXK.Text = "Reaktanz Xk'"
         '
-        'lblKL_
+        'lblLK_
         '
-        Me.lblKL_.AutoSize = True
-        Me.lblKL_.Location = New System.Drawing.Point(191, 51)
-        Me.lblKL_.Name = "lblKL_"
-        Me.lblKL_.Size = New System.Drawing.Size(15, 13)
-        Me.lblKL_.TabIndex = 5
-        Me.lblKL_.Text = "m"
+        Me.lblLK_.AutoSize = True
+        Me.lblLK_.Location = New System.Drawing.Point(191, 51)
+        Me.lblLK_.Name = "lblLK_"
+        Me.lblLK_.Size = New System.Drawing.Size(15, 13)
+        Me.lblLK_.TabIndex = 5
+        Me.lblLK_.Text = "m"
         '
         'numLK
         '
@@ -275,7 +275,7 @@ Partial Class frmKabel
     Friend WithEvents numXK As NumValueInputLib.NumValueInput
     Friend WithEvents lblXK_ As System.Windows.Forms.Label
     Friend WithEvents lblXK As System.Windows.Forms.Label
-    Friend WithEvents lblKL_ As System.Windows.Forms.Label
+    Friend WithEvents lblLK_ As System.Windows.Forms.Label
     Friend WithEvents numLK As NumValueInputLib.NumValueInput
     Friend WithEvents lblQ_ As System.Windows.Forms.Label
     Friend WithEvents numQ As NumValueInputLib.NumValueInput
